@@ -32,11 +32,11 @@ Public Class Form1Tests
 
     ''' <summary>Waits until the stand-in has recorded count programs, and returns its lines.</summary>
     Private Function Started(ByVal count As Integer) As String()
-        Dim lines As String() = File.ReadAllLines(log)
+        Dim lines As String() = {}
         For tries As Integer = 1 To 100
+            lines = File.ReadAllLines(log)
             If lines.Length >= count Then Exit For
             Threading.Thread.Sleep(50)
-            lines = File.ReadAllLines(log)
         Next
         Return lines
     End Function
