@@ -74,7 +74,7 @@ Public Class Form1
     End Sub
 
     Private Sub IME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IME.Click
-        Process.Start("C:\WINDOWS\SoftwareDistribution\Download\73d59c9e3d4d5fcb5b4ae53fa6c6e99f\cplexe.exe")
+        Process.Start("cplexe.exe")
     End Sub
     Private Sub コンポーネントサービス_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles コンポーネントサービス.Click
         Process.Start("dcomcnfg.exe")
@@ -97,7 +97,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Process.Start("C:\WINDOWS\SoftwareDistribution\Download\73d59c9e3d4d5fcb5b4ae53fa6c6e99f\fxscover.exe")
+        Process.Start("fxscover.exe")
     End Sub
 
     Private Sub 新しい接続ウィザード_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新しい接続ウィザード.Click
@@ -199,7 +199,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
-        Process.Start("C:\WINDOWS\SoftwareDistribution\Download\73d59c9e3d4d5fcb5b4ae53fa6c6e99f\tcptest.exe")
+        Process.Start("tcptest.exe")
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click

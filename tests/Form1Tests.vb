@@ -83,6 +83,8 @@ Public Class Form1Tests
         Assert.EndsWith("/compmgmt.msc", Started(2)(1))
         ClickButton("ネットワーク診断ツール")
         Assert.Equal("/WINDOWS/network diagnostic/xpnetdiag.exe", Started(3)(2))
+        ClickButton("IME")
+        Assert.EndsWith("/cplexe.exe", Started(4)(3))
     End Sub
 
     <Fact>
