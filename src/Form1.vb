@@ -45,11 +45,7 @@ Public Class Form1
         Process.Start("msmsgs.exe")
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, binds this method to ユーザー補助の設定ウィザード. Renaming the
-    ''' method keeps that binding, but renaming the control means this clause must change too.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ユーザー補助の設定ウィザード.Click
+    Private Sub ユーザー補助の設定ウィザード_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ユーザー補助の設定ウィザード.Click
         Process.Start("accwiz.exe")
     End Sub
 
@@ -57,11 +53,7 @@ Public Class Form1
         Process.Start("cleanmgr.exe")
     End Sub
 
-    ''' <summary>
-    ''' This method is bound to Button1 through its Handles clause. The handler that is named
-    ''' Button1_Click belongs to a different button.
-    ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Process.Start("cliconfg.exe")
     End Sub
 
@@ -142,10 +134,7 @@ Public Class Form1
         Process.Start("narrator.exe")
     End Sub
 
-    ''' <summary>
-    ''' This method handles バックアップまたは復元ウィザード. The Button7 button is served by Button7_Click_1.
-    ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バックアップまたは復元ウィザード.Click
+    Private Sub バックアップまたは復元ウィザード_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バックアップまたは復元ウィザード.Click
         Process.Start("ntbackup.exe")
     End Sub
 
@@ -157,7 +146,7 @@ Public Class Form1
         Process.Start("osk.exe")
     End Sub
 
-    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Process.Start("rtcshare.exe")
     End Sub
 
