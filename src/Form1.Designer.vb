@@ -46,9 +46,9 @@ Partial Class Form1
         Me.ネットワーク診断ツール = New System.Windows.Forms.Button
         Me.エクスプローラー = New System.Windows.Forms.Button
         Me.レジストリ = New System.Windows.Forms.Button
-        Me.システム系00 = New System.Windows.Forms.TabPage
-        Me.Button23 = New System.Windows.Forms.Button
         Me.システム系2 = New System.Windows.Forms.TabPage
+        Me.Button23 = New System.Windows.Forms.Button
+        Me.システム系3 = New System.Windows.Forms.TabPage
         Me.Button21 = New System.Windows.Forms.Button
         Me.Button20 = New System.Windows.Forms.Button
         Me.Button16 = New System.Windows.Forms.Button
@@ -88,8 +88,8 @@ Partial Class Form1
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker
         Me.TabControl1.SuspendLayout()
         Me.システム系.SuspendLayout()
-        Me.システム系00.SuspendLayout()
         Me.システム系2.SuspendLayout()
+        Me.システム系3.SuspendLayout()
         Me.遊び系.SuspendLayout()
         Me.ゲーム.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
@@ -98,8 +98,8 @@ Partial Class Form1
         'TabControl1
         '
         Me.TabControl1.Controls.Add(Me.システム系)
-        Me.TabControl1.Controls.Add(Me.システム系00)
         Me.TabControl1.Controls.Add(Me.システム系2)
+        Me.TabControl1.Controls.Add(Me.システム系3)
         Me.TabControl1.Controls.Add(Me.遊び系)
         Me.TabControl1.Controls.Add(Me.ゲーム)
         Me.TabControl1.Location = New System.Drawing.Point(1, 65)
@@ -330,15 +330,15 @@ Partial Class Form1
         Me.レジストリ.Text = "レジストリ"
         Me.レジストリ.UseVisualStyleBackColor = False
         '
-        'システム系00
+        'システム系2
         '
-        Me.システム系00.Controls.Add(Me.Button23)
-        Me.システム系00.Location = New System.Drawing.Point(4, 21)
-        Me.システム系00.Name = "システム系00"
-        Me.システム系00.Size = New System.Drawing.Size(476, 325)
-        Me.システム系00.TabIndex = 4
-        Me.システム系00.Text = "システム系2"
-        Me.システム系00.UseVisualStyleBackColor = True
+        Me.システム系2.Controls.Add(Me.Button23)
+        Me.システム系2.Location = New System.Drawing.Point(4, 21)
+        Me.システム系2.Name = "システム系2"
+        Me.システム系2.Size = New System.Drawing.Size(476, 325)
+        Me.システム系2.TabIndex = 4
+        Me.システム系2.Text = "システム系2"
+        Me.システム系2.UseVisualStyleBackColor = True
         '
         'Button23
         '
@@ -349,33 +349,33 @@ Partial Class Form1
         Me.Button23.Text = "デフラグツール"
         Me.Button23.UseVisualStyleBackColor = True
         '
-        'システム系2
+        'システム系3
         '
-        Me.システム系2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.システム系2.Controls.Add(Me.Button21)
-        Me.システム系2.Controls.Add(Me.Button20)
-        Me.システム系2.Controls.Add(Me.Button16)
-        Me.システム系2.Controls.Add(Me.Button7)
-        Me.システム系2.Controls.Add(Me.スクリーンキーボード)
-        Me.システム系2.Controls.Add(Me.ナレーター)
-        Me.システム系2.Controls.Add(Me.同期させる項目)
-        Me.システム系2.Controls.Add(Me.拡大鏡)
-        Me.システム系2.Controls.Add(Me.Button2)
-        Me.システム系2.Controls.Add(Me.外字エディッタ)
-        Me.システム系2.Controls.Add(Me.ダイヤラ)
-        Me.システム系2.Controls.Add(Me.DDE共有)
-        Me.システム系2.Controls.Add(Me.IME)
-        Me.システム系2.Controls.Add(Me.ネットミーティング)
-        Me.システム系2.Controls.Add(Me.クリップブック)
-        Me.システム系2.Controls.Add(Me.WindowsMessenger)
-        Me.システム系2.Controls.Add(Me.メモ帳)
-        Me.システム系2.Location = New System.Drawing.Point(4, 21)
-        Me.システム系2.Name = "システム系2"
-        Me.システム系2.Padding = New System.Windows.Forms.Padding(3)
-        Me.システム系2.Size = New System.Drawing.Size(476, 325)
-        Me.システム系2.TabIndex = 1
-        Me.システム系2.Text = "システム系3"
-        Me.システム系2.UseVisualStyleBackColor = True
+        Me.システム系3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.システム系3.Controls.Add(Me.Button21)
+        Me.システム系3.Controls.Add(Me.Button20)
+        Me.システム系3.Controls.Add(Me.Button16)
+        Me.システム系3.Controls.Add(Me.Button7)
+        Me.システム系3.Controls.Add(Me.スクリーンキーボード)
+        Me.システム系3.Controls.Add(Me.ナレーター)
+        Me.システム系3.Controls.Add(Me.同期させる項目)
+        Me.システム系3.Controls.Add(Me.拡大鏡)
+        Me.システム系3.Controls.Add(Me.Button2)
+        Me.システム系3.Controls.Add(Me.外字エディッタ)
+        Me.システム系3.Controls.Add(Me.ダイヤラ)
+        Me.システム系3.Controls.Add(Me.DDE共有)
+        Me.システム系3.Controls.Add(Me.IME)
+        Me.システム系3.Controls.Add(Me.ネットミーティング)
+        Me.システム系3.Controls.Add(Me.クリップブック)
+        Me.システム系3.Controls.Add(Me.WindowsMessenger)
+        Me.システム系3.Controls.Add(Me.メモ帳)
+        Me.システム系3.Location = New System.Drawing.Point(4, 21)
+        Me.システム系3.Name = "システム系3"
+        Me.システム系3.Padding = New System.Windows.Forms.Padding(3)
+        Me.システム系3.Size = New System.Drawing.Size(476, 325)
+        Me.システム系3.TabIndex = 1
+        Me.システム系3.Text = "システム系3"
+        Me.システム系3.UseVisualStyleBackColor = True
         '
         'Button21
         '
@@ -715,8 +715,8 @@ Partial Class Form1
         Me.Text = "一発Ver.3+"
         Me.TabControl1.ResumeLayout(False)
         Me.システム系.ResumeLayout(False)
-        Me.システム系00.ResumeLayout(False)
         Me.システム系2.ResumeLayout(False)
+        Me.システム系3.ResumeLayout(False)
         Me.遊び系.ResumeLayout(False)
         Me.ゲーム.ResumeLayout(False)
         Me.MenuStrip1.ResumeLayout(False)
@@ -727,7 +727,7 @@ Partial Class Form1
     End Sub
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents システム系 As System.Windows.Forms.TabPage
-    Friend WithEvents システム系2 As System.Windows.Forms.TabPage
+    Friend WithEvents システム系3 As System.Windows.Forms.TabPage
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ファイルToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -786,7 +786,7 @@ Partial Class Form1
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button21 As System.Windows.Forms.Button
     Friend WithEvents Button22 As System.Windows.Forms.Button
-    Friend WithEvents システム系00 As System.Windows.Forms.TabPage
+    Friend WithEvents システム系2 As System.Windows.Forms.TabPage
     Friend WithEvents Button23 As System.Windows.Forms.Button
 
 End Class
